@@ -1,0 +1,49 @@
+Public Class Form1
+
+    Private Sub btnGenerateEnc_Click(sender As Object, e As EventArgs) Handles btnGenerateEnc.Click
+        Dim temp As String
+        Dim result_encrypt As String
+        Dim plain_text As String
+        Dim len_plain_text, len_key As Integer
+
+        plain_text = tbText.Text
+        len_plain_text = Len(tbText.Text)
+        len_key = Len(tbKey.Text)
+        result_encrypt = ""
+
+        For i As Integer = 1 To len_plain_text Step 1
+            temp = Mid(plain_text, i, 1)
+            temp = Asc(temp)
+            temp = temp + len_key - 10
+            temp = Chr(temp)
+
+            result_encrypt = result_encrypt + temp
+        Next i
+
+        tbResult.Text = result_encrypt
+
+    End Sub
+
+    Private Sub btnGenerateDec_Click(sender As Object, e As EventArgs) Handles btnGenerateDec.Click
+        Dim temp As String
+        Dim result_encrypt As String
+        Dim plain_text As String
+        Dim len_plain_text, len_key As Integer
+
+        plain_text = tbText2.Text
+        len_plain_text = Len(tbText2.Text)
+        len_key = Len(tbKey2.Text)
+        result_encrypt = ""
+
+        For i As Integer = 1 To len_plain_text Step 1
+            temp = Mid(plain_text, i, 1)
+            temp = Asc(temp)
+            temp = temp - len_key + 10
+            temp = Chr(temp)
+
+            result_encrypt = result_encrypt + temp
+        Next i
+
+        tbResult2.Text = result_encrypt
+    End Sub
+End Class
