@@ -13,9 +13,9 @@ Public Class Form1
 
         For i As Integer = 1 To len_plain_text Step 1
             temp = Mid(plain_text, i, 1)
-            temp = Asc(temp)
-            temp = temp + len_key - 10
-            temp = Chr(temp)
+            temp = AscW(temp)
+            temp = (temp + len_key - 10) And &HFFFF
+            temp = ChrW(temp)
 
             result_encrypt = result_encrypt + temp
         Next i
@@ -37,9 +37,9 @@ Public Class Form1
 
         For i As Integer = 1 To len_plain_text Step 1
             temp = Mid(plain_text, i, 1)
-            temp = Asc(temp)
-            temp = temp - len_key + 10
-            temp = Chr(temp)
+            temp = AscW(temp)
+            temp = (temp - len_key + 10) And &HFFFF
+            temp = ChrW(temp)
 
             result_encrypt = result_encrypt + temp
         Next i

@@ -24,6 +24,13 @@ Public Class Form1Tests
         Assert.Equal("Hello", ClickBox("btnGenerateDec", "2", "A^eeh", "abc"))
     End Sub
 
+    <Theory>
+    <InlineData("Zażółć", "abc")>
+    <InlineData("ÿ�", "abcdefghijklmn")>
+    Public Sub DecryptGivesBackAnyTextEncryptedWithTheSameKey(text As String, key As String)
+        Assert.Equal(text, ClickBox("btnGenerateDec", "2", ClickBox("btnGenerateEnc", "", text, key), key))
+    End Sub
+
     <Fact>
     Public Sub EmptyTextGivesEmptyResult()
         Assert.Equal("", ClickBox("btnGenerateEnc", "", "", "abc"))
